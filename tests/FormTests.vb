@@ -1,0 +1,53 @@
+Imports System.Windows.Forms
+Imports Graph_Explorer
+Imports Xunit
+
+''' <summary>
+''' Drives the program's real forms. One class, so that no two tests run windows at once.
+''' </summary>
+Public Class FormTests
+
+    ''' <summary>
+    ''' Runs action and answers with reply the first T that it opens as a dialog. A T that reply leaves
+    ''' open is closed with Abort, so that a broken answer fails instead of hanging. Returns the T, if one opened.
+    ''' </summary>
+    Private Shared Function Answer(Of T As Form)(ByVal action As Action, ByVal reply As Action(Of T)) As T
+        Dim dialog As T = Nothing
+        Using timer As New Timer With {.Interval = 10}
+            AddHandler timer.Tick, Sub()
+                                       dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                       If dialog Is Nothing Then Return
+                                       timer.Stop()
+                                       reply(dialog)
+                                       If dialog.DialogResult = DialogResult.None Then dialog.DialogResult = DialogResult.Abort
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return dialog
+    End Function
+
+    Private Shared Sub Click(ByVal form As Form, ByVal button As String)
+        CType(form.Controls(button), Button).PerformClick()
+    End Sub
+
+    Private Shared Sub PressEscape(ByVal form As Form)
+        form.PreProcessMessage(Message.Create(form.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero))
+    End Sub
+
+    <Fact>
+    Public Sub SaveGraphQuestionClosesWithTheResultOfEachAnswer()
+        Dim ask = Function(reply As Action(Of Form3)) As DialogResult
+                      Using question As New Form3
+                          Dim result As DialogResult
+                          Answer(Sub() result = question.ShowDialog(), reply)
+                          Return result
+                      End Using
+                  End Function
+        Assert.Equal(DialogResult.Yes, ask(Sub(f) Click(f, "Button1")))
+        Assert.Equal(DialogResult.No, ask(Sub(f) Click(f, "Button2")))
+        Assert.Equal(DialogResult.Cancel, ask(Sub(f) Click(f, "Button3")))
+        Assert.Equal(DialogResult.Cancel, ask(AddressOf PressEscape))
+    End Sub
+
+End Class
