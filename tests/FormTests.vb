@@ -9,17 +9,18 @@ Public Class FormTests
 
     ''' <summary>
     ''' Runs action and answers with reply the first T that it opens as a dialog. A T that reply leaves
-    ''' open is closed with Abort, so that a broken answer fails instead of hanging. Returns the T, if one opened.
+    ''' open is closed with Abort at the next tick, so that a broken answer fails instead of hanging. Returns the T, if one opened.
     ''' </summary>
     Private Shared Function Answer(Of T As Form)(ByVal action As Action, ByVal reply As Action(Of T)) As T
         Dim dialog As T = Nothing
         Using timer As New Timer With {.Interval = 10}
             AddHandler timer.Tick, Sub()
-                                       dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                       If dialog Is Nothing Then Return
-                                       timer.Stop()
-                                       reply(dialog)
-                                       If dialog.DialogResult = DialogResult.None Then dialog.DialogResult = DialogResult.Abort
+                                       If dialog IsNot Nothing Then
+                                           dialog.DialogResult = DialogResult.Abort
+                                       Else
+                                           dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                           If dialog IsNot Nothing Then reply(dialog)
+                                       End If
                                    End Sub
             timer.Start()
             action()
@@ -48,6 +49,21 @@ Public Class FormTests
         Assert.Equal(DialogResult.No, ask(Sub(f) Click(f, "Button2")))
         Assert.Equal(DialogResult.Cancel, ask(Sub(f) Click(f, "Button3")))
         Assert.Equal(DialogResult.Cancel, ask(AddressOf PressEscape))
+    End Sub
+
+    <Fact>
+    Public Sub HelpWindowShowsItsHelpTextAndClosesWithClose()
+        Using help As New Form2
+            Dim shown As String = Nothing
+            Answer(Sub() help.ShowDialog(), Sub(f As Form2)
+                                                shown = f.Controls("Label9").Text
+                                                Click(f, "Button1")
+                                            End Sub)
+            Dim text As String = New System.ComponentModel.ComponentResourceManager(GetType(Form2)).GetString("Label9.Text")
+            Assert.False(String.IsNullOrWhiteSpace(text))
+            Assert.Equal(text, shown)
+            Assert.Equal(DialogResult.Cancel, help.DialogResult)
+        End Using
     End Sub
 
 End Class
