@@ -18,7 +18,7 @@ Public Class FormTests
                                        If dialog IsNot Nothing Then
                                            dialog.DialogResult = DialogResult.Abort
                                        Else
-                                           dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                           dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                                            If dialog IsNot Nothing Then reply(dialog)
                                        End If
                                    End Sub
@@ -52,13 +52,49 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub HelpWindowShowsItsHelpTextAndClosesWithClose()
-        Using help As New Form2
+    Public Sub StartOpensTheMainWindow()
+        Dim main As Form1 = Answer(Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}), Sub(f As Form1) f.Close())
+        Assert.NotNull(main)
+    End Sub
+
+    <Fact>
+    Public Sub SaveGraphAddsOverwritesOrLeavesTheListByTheAnswer()
+        Using main As New Form1
+            main.Show()
+            Dim list = CType(main.Controls("ListBox1"), ListBox)
+            Dim save = Function(graph As String, reply As Action(Of Form3)) As Form3
+                           main.Controls("TextBox1").Text = graph
+                           Return Answer(Sub() Click(main, "Button1"), reply)
+                       End Function
+            Dim yes As Action(Of Form3) = Sub(f) Click(f, "Button1")
+
+            Assert.Null(save("A", yes)) ' no current graph: added without the question
+            Assert.NotNull(save("B", yes))
+            list.SelectedIndex = 0
+            save("C", yes)
+            Assert.Equal({"A", "B", "C"}, list.Items.Cast(Of String)())
+            Assert.Equal(2, list.SelectedIndex)
+
+            list.SelectedIndex = 1
+            save("D", Sub(f) Click(f, "Button2"))
+            Assert.Equal({"A", "D", "C"}, list.Items.Cast(Of String)())
+            Assert.Equal(1, list.SelectedIndex)
+
+            save("E", Sub(f) Click(f, "Button3"))
+            Assert.Equal({"A", "D", "C"}, list.Items.Cast(Of String)())
+            Assert.Equal(1, list.SelectedIndex)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpOpensTheHelpWindowWithItsTextAndCloseClosesIt()
+        Using main As New Form1
+            main.Show()
             Dim shown As String = Nothing
-            Answer(Sub() help.ShowDialog(), Sub(f As Form2)
-                                                shown = f.Controls("Label9").Text
-                                                Click(f, "Button1")
-                                            End Sub)
+            Dim help As Form2 = Answer(Sub() Click(main, "Button2"), Sub(f As Form2)
+                                                                           shown = f.Controls("Label9").Text
+                                                                           Click(f, "Button1")
+                                                                       End Sub)
             Dim text As String = New System.ComponentModel.ComponentResourceManager(GetType(Form2)).GetString("Label9.Text")
             Assert.False(String.IsNullOrWhiteSpace(text))
             Assert.Equal(text, shown)
