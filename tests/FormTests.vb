@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports Graph_Explorer
-Imports Xunit
-
 ''' <summary>
 ''' Drives the program's real forms. One class, so that no two tests run windows at once.
 ''' </summary>
